@@ -1,6 +1,6 @@
 Imports Microsoft.VisualBasic.Compatibility.VB6
 
-Friend Class ImageViewerForm
+Friend Class Imgview
 	Inherits System.Windows.Forms.Form
 
 	Private Clipped As Boolean
