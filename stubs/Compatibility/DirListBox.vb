@@ -17,6 +17,7 @@ Public Class DirListBox
             value = value.Replace("\"c, System.IO.Path.DirectorySeparatorChar)
             Dim folders() As String = System.IO.Directory.GetDirectories(value)
             _path = System.IO.Path.GetFullPath(value)
+            If _path <> System.IO.Path.GetPathRoot(_path) Then _path = _path.TrimEnd(System.IO.Path.DirectorySeparatorChar)
             Items.Clear()
             If System.IO.Directory.GetParent(_path) IsNot Nothing Then Items.Add("..")
             For Each folder As String In folders
