@@ -62,6 +62,8 @@ Friend Class Imgview
         Application.DoEvents()
         System.Threading.Thread.Sleep(3000)
         Open7.Close()
+        ' Points SetDir's lists at the saved folder, as loading SetDir did in VB6.
+        SetDir.SetDir_Load(Me, EventArgs.Empty)
         Update_ImgView()
         ClipControl()
     End Sub

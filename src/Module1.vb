@@ -66,7 +66,7 @@ Module Module1
 	''' </summary>
 	Public Sub GetCurDir()
 		Dim textstream As System.IO.StreamReader
-		textstream = New System.IO.StreamReader("readset.txt", System.Text.Encoding.Default)
+		textstream = New System.IO.StreamReader("readset.txt", System.Text.Encoding.GetEncoding("shift_jis"))
 		
 		FileContents = ""
 		FileContents = textstream.ReadToEnd

@@ -60,7 +60,7 @@ DrvErrHandler: MsgBox("ディスクをセットしてください", MsgBoxStyle.
         Resume Next
 	End Sub
 	
-	Private Sub SetDir_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
+	Friend Sub SetDir_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
 		
 		On Error GoTo Cr_Err
 		
