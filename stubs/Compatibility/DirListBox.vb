@@ -1,9 +1,10 @@
-' Stand-in for the VB6 compatibility library's DirListBox: lists the subfolders of Path, with
-' ".." to go up; a double-click opens the folder and raises Change.
+' Stand-in for the VB6 compatibility library's DirListBox: lists the open folder and those above
+' it, then its subfolders, indented by depth; a double-click opens one and raises Change.
 Public Class DirListBox
     Inherits ListBox
 
     Private _path As String = CurDir()
+    Private ReadOnly folders As New List(Of String)
 
     Public Event Change As EventHandler
 
@@ -15,23 +16,31 @@ Public Class DirListBox
             ' Takes Windows paths ("pics\") too; throws when the folder can't be opened, before
             ' anything is changed.
             value = value.Replace("\"c, System.IO.Path.DirectorySeparatorChar)
-            Dim folders() As String = System.IO.Directory.GetDirectories(value)
+            Dim subfolders() As String = System.IO.Directory.GetDirectories(value)
+            Array.Sort(subfolders)
             _path = System.IO.Path.GetFullPath(value)
             If _path <> System.IO.Path.GetPathRoot(_path) Then _path = _path.TrimEnd(System.IO.Path.DirectorySeparatorChar)
+            folders.Clear()
+            Dim d As New System.IO.DirectoryInfo(_path)
+            Do While d IsNot Nothing
+                folders.Insert(0, d.FullName)
+                d = d.Parent
+            Loop
+            Dim open As Integer = folders.Count - 1
+            folders.AddRange(subfolders)
             Items.Clear()
-            If System.IO.Directory.GetParent(_path) IsNot Nothing Then Items.Add("..")
-            For Each folder As String In folders
-                Items.Add(System.IO.Path.GetFileName(folder))
+            For i As Integer = 0 To folders.Count - 1
+                Dim name As String = System.IO.Path.GetFileName(folders(i))
+                Items.Add(Space(2 * Math.Min(i, open + 1)) & If(name = "", folders(i), name))
             Next
+            SelectedIndex = open
             RaiseEvent Change(Me, EventArgs.Empty)
         End Set
     End Property
 
     Protected Overrides Sub OnDoubleClick(ByVal e As EventArgs)
         MyBase.OnDoubleClick(e)
-        If SelectedItem IsNot Nothing Then
-            Path = System.IO.Path.GetFullPath(System.IO.Path.Combine(_path, CStr(SelectedItem)))
-        End If
+        If SelectedIndex >= 0 Then Path = folders(SelectedIndex)
     End Sub
 
 End Class
