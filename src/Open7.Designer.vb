@@ -103,6 +103,7 @@ Partial Class Open7
         Me.Text1.ReadOnly = True
         Me.Text1.Size = New System.Drawing.Size(320, 31)
         Me.Text1.TabIndex = 5
+        Me.Text1.TabStop = False
         Me.Text1.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         Me.Text1.Visible = False
         '
