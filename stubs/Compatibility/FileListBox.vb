@@ -16,7 +16,7 @@ Public Class FileListBox
         End Get
         Set(ByVal value As String)
             _path = value.Replace("\"c, System.IO.Path.DirectorySeparatorChar)
-            Refresh()
+            ListFiles()
         End Set
     End Property
 
@@ -26,11 +26,11 @@ Public Class FileListBox
         End Get
         Set(ByVal value As String)
             _pattern = value
-            Refresh()
+            ListFiles()
         End Set
     End Property
 
-    Public Overrides Sub Refresh()
+    Private Sub ListFiles()
         Items.Clear()
         For Each file As String In System.IO.Directory.GetFiles(_path)
             Dim name As String = System.IO.Path.GetFileName(file)
@@ -41,7 +41,6 @@ Public Class FileListBox
                 End If
             Next
         Next
-        MyBase.Refresh()
     End Sub
 
 End Class
