@@ -56,7 +56,7 @@ Friend Class SetDir
         Dir1.Path = Drive1.Drive
         Exit Sub
 DrvErrHandler: MsgBox("ディスクをセットしてください", MsgBoxStyle.OkOnly + MsgBoxStyle.Critical, "ドライブエラー") 'ドライブ選定エラー
-        Dir1.Path = Drive1.Drive
+        Drive1.Drive = Dir1.Path
         Resume Next
 	End Sub
 	

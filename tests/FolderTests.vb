@@ -30,6 +30,25 @@ Public Class FolderTests
         Assert.Equal(folder & "\", IO.File.ReadAllText("readset.txt", Text.Encoding.GetEncoding("shift_jis")))
     End Sub
 
+    ' A drive with no disk asks for one, then the lists go back to the drive they were on.
+    <Fact>
+    Public Sub DriveWithNoDiskGoesBackToTheOldDrive()
+        Start(MakeFolder("quiz", "いぬ", "ねこ", "とり"))
+        Forms.Imgview.フォルダの指定ToolStripMenuItem.PerformClick()
+        Dim drive As String = Forms.SetDir.Drive1.Drive
+        Forms.SetDir.Drive1.Items.Add(IO.Path.Combine(IO.Path.GetTempPath(), "match-tests", "no disk"))
+        Using ok As New Timer With {.Interval = 300, .Enabled = True}
+            AddHandler ok.Tick, Sub()
+                                    For Each f As Form In Application.OpenForms
+                                        If f.GetType().Name = "MessageBoxForm" Then f.Close() : Exit For
+                                    Next
+                                End Sub
+            Forms.SetDir.Drive1.SelectedIndex = Forms.SetDir.Drive1.Items.Count - 1
+        End Using
+        Assert.Equal(drive, Forms.SetDir.Drive1.Drive)
+        Forms.SetDir.Close()
+    End Sub
+
     ' A saved folder that no longer exists and a folder of one picture give no question and no error.
     <Fact>
     Public Sub MissingFolderAndSinglePictureAreHarmless()
