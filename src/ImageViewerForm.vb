@@ -74,6 +74,8 @@ Friend Class Imgview
         Dim gr As System.Drawing.Graphics
         Dim pn As System.Drawing.Pen
         If Junbi = 1 Then Exit Sub
+        ' The mark from the last answer is replaced below.
+        If Not PictureBox1.Image Is Nothing Then PictureBox1.Image.Dispose()
         ' Sentak 1 means the left picture is correct; Image3_Click checks for 2.
         If Sentak = 1 Then
             wave_play("smaru.wav", 0)
@@ -101,6 +103,7 @@ Friend Class Imgview
             gr.Dispose()
             PictureBox1.Image = bm
         End If
+        pn.Dispose()
         ' While Junbi is 1 the answer pictures ignore clicks, and Command1 only advances when
         ' Junbi is 1.
         Junbi = 1
@@ -128,6 +131,8 @@ Friend Class Imgview
         Dim pn As System.Drawing.Pen
 
         If Junbi = 1 Then Exit Sub
+        ' The mark from the last answer is replaced below.
+        If Not PictureBox2.Image Is Nothing Then PictureBox2.Image.Dispose()
         If Sentak = 2 Then
             wave_play("smaru.wav", 0)
             Tokuten = Tokuten + 10
@@ -152,6 +157,7 @@ Friend Class Imgview
             gr.Dispose()
             PictureBox2.Image = bm
         End If
+        pn.Dispose()
 
         Junbi = 1
         PictureBox2.Visible = True
@@ -181,15 +187,19 @@ Friend Class Imgview
             Image1.SizeMode = System.Windows.Forms.PictureBoxSizeMode.Normal
             ' The file name in Label1 is appended to Curdirs, so Curdirs must end with a
             ' separator.
+            If Not Image1.Image Is Nothing Then Image1.Image.Dispose()
             Image1.Image = System.Drawing.Image.FromFile(Curdirs & Label1.Text)
+            ' Normal mode leaves the control's size as it was; it is set to the picture's, so the
+            ' size measured below is the picture's.
+            Image1.Size = Image1.Image.Size
 
             ' mmを取得
             iw = FromPixelsUserWidth(Image1.Width, 794, 794)
             ih = FromPixelsUserHeight(Image1.Height, 573.853, 556)
             ImageWidth(Index) = iw : ImageHeight(Index) = ih
             ' An image that fits the square is centred at its own size. Otherwise the longer side
-            ' is set to the square; example: iw 400 and ih 200 with a 281 by 241 square give width
-            ' 281 and height 241 * 200 / 400 = 120.5.
+            ' is set to the square and the other keeps the picture's proportions; example: iw 400 and
+            ' ih 200 with a 281 by 241 square give width 281 and height 281 * 200 / 400 = 140.5.
             If iw <= SquareWidth And ih <= SquareHeight Then
                 Image1.Top = ToPixelsUserY(IMTop(Index) + (SquareHeight - ih) / 2, 0, 573.853, 556)
                 Image1.Left = ToPixelsUserX(ImageLeft(Index) + (SquareWidth - iw) / 2, 0, 794, 794)
@@ -197,14 +207,14 @@ Friend Class Imgview
             ElseIf iw >= ih Then
 
                 Image1.Width = ToPixelsUserWidth(SquareWidth, 794, 794)
-                Image1.Height = ToPixelsUserHeight((SquareHeight * ih / iw), 573.853, 556)
+                Image1.Height = ToPixelsUserHeight((SquareWidth * ih / iw), 573.853, 556)
                 Image1.Top = ToPixelsUserY(IMTop(Index) + (SquareHeight - FromPixelsUserHeight(Image1.Height, 573.853, 556)) / 2, 0, 573.853, 556)
                 Image1.Left = ToPixelsUserX(ImageLeft(Index), 0, 794, 794)
 
             Else
 
 
-                Image1.Width = ToPixelsUserWidth((SquareWidth * iw / ih), 794, 794)
+                Image1.Width = ToPixelsUserWidth((SquareHeight * iw / ih), 794, 794)
                 Image1.Height = ToPixelsUserHeight(SquareHeight, 573.853, 556)
                 Image1.Top = ToPixelsUserY(IMTop(Index), 0, 573.853, 556)
                 Image1.Left = ToPixelsUserX(ImageLeft(Index) + (SquareWidth - FromPixelsUserWidth(Image1.Width, 794, 794)) / 2, 0, 794, 794)
