@@ -69,14 +69,14 @@ Friend Class Imgview
     End Sub
 
 
-    Private Sub Image2_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Image3.Click
+    Private Sub Image3_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Image3.Click
         Dim bm As System.Drawing.Bitmap
         Dim gr As System.Drawing.Graphics
         Dim pn As System.Drawing.Pen
         If Junbi = 1 Then Exit Sub
         ' The mark from the last answer is replaced below.
         If Not PictureBox1.Image Is Nothing Then PictureBox1.Image.Dispose()
-        ' Sentak 1 means the left picture is correct; Image3_Click checks for 2.
+        ' Sentak 1 means the left picture is correct; Image4_Click checks for 2.
         If Sentak = 1 Then
             wave_play("smaru.wav", 0)
             Tokuten = Tokuten + 10
@@ -125,7 +125,7 @@ Friend Class Imgview
     End Sub
 
 
-    Private Sub Image3_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Image4.Click
+    Private Sub Image4_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Image4.Click
         Dim bm As System.Drawing.Bitmap
         Dim gr As System.Drawing.Graphics
         Dim pn As System.Drawing.Pen
