@@ -80,11 +80,11 @@ Friend Class Imgview
         If Sentak = 1 Then
             wave_play("smaru.wav", 0)
             Tokuten = Tokuten + 10
-            TotalQuestions = TotalQuestions + 1
+            CorrectAnswers = CorrectAnswers + 1
             ' The bar is split into ten steps. Example: width 800 and Picture1 width 35 give 76 px
             ' per correct answer, so 3 answers put the marker at 228.
-            Picture1.Left = CInt(TotalQuestions * ((Width - Picture1.Width - 5) / 10))
-            Shape5.Width = CInt(TotalQuestions * ((Width - Picture1.Width - 6) / 10))
+            Picture1.Left = CInt(CorrectAnswers * ((Width - Picture1.Width - 5) / 10))
+            Shape5.Width = CInt(CorrectAnswers * ((Width - Picture1.Width - 6) / 10))
             bm = New System.Drawing.Bitmap(PictureBox1.Width, PictureBox1.Height)
             gr = System.Drawing.Graphics.FromImage(bm)
             pn = New System.Drawing.Pen(System.Drawing.Color.Red, 5)
@@ -136,9 +136,9 @@ Friend Class Imgview
         If Sentak = 2 Then
             wave_play("smaru.wav", 0)
             Tokuten = Tokuten + 10
-            TotalQuestions = TotalQuestions + 1
-            Picture1.Left = CInt(TotalQuestions * ((Width - Picture1.Width - 5) / 10))
-            Shape5.Width = CInt(TotalQuestions * ((Width - Picture1.Width - 6) / 10))
+            CorrectAnswers = CorrectAnswers + 1
+            Picture1.Left = CInt(CorrectAnswers * ((Width - Picture1.Width - 5) / 10))
+            Shape5.Width = CInt(CorrectAnswers * ((Width - Picture1.Width - 6) / 10))
 
             bm = New System.Drawing.Bitmap(PictureBox2.Width, PictureBox2.Height)
             gr = System.Drawing.Graphics.FromImage(bm)
@@ -353,10 +353,10 @@ Friend Class Imgview
             ' PictureBox1 and PictureBox2 sit inside Image3 and Image4, so they are not in the
             ' snapshot and are re-centred here. The progress marker and slide pictures are also
             ' placed from the new width, not scaled.
-            Picture1.Left = CInt(TotalQuestions * ((Width - Picture1.Width - 5) / 10))
+            Picture1.Left = CInt(CorrectAnswers * ((Width - Picture1.Width - 5) / 10))
             Picture2.Left = CInt(Width + 5)
             Picture3.Left = CInt(-Picture3.Width - 5)
-            Shape5.Width = CInt(TotalQuestions * ((Width - Picture1.Width - 6) / 10))
+            Shape5.Width = CInt(CorrectAnswers * ((Width - Picture1.Width - 6) / 10))
             PictureBox1.Top = CInt((Image3.Height - PictureBox1.Height) / 2)
             PictureBox1.Left = CInt((Image3.Width - PictureBox1.Width) / 2)
             PictureBox2.Top = CInt((Image4.Height - PictureBox2.Height) / 2)

@@ -19,7 +19,7 @@ Module Module1
 	Public Daisu As Short
 	Public Sentak As Short
 	Public Def_path As String
-	Public TotalQuestions As Short
+	Public CorrectAnswers As Short
 	Public Junbi As Short
 	Public Tokuten As Short
 	Public Monsu As Short

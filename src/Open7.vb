@@ -7,7 +7,7 @@ Friend Class Open7
 	Private Sub Command1_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command1.Click
 		Tokuten = 0
 		Monsu = 0
-		TotalQuestions = 0
+		CorrectAnswers = 0
 		Imgview.Picture1.Left = 0
 		Imgview.Shape5.Width = 0
 		Me.Close()

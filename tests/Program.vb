@@ -25,7 +25,7 @@ Friend Module Program
     Public Sub Start(ByVal folder As String)
         If folder IsNot Nothing Then IO.File.WriteAllText("readset.txt", folder & "\", Text.Encoding.GetEncoding("shift_jis"))
         If Forms.Imgview IsNot Nothing Then Forms.Imgview.Close()
-        TotalQuestions = 0 ' as in a new process; Load resets the rest
+        CorrectAnswers = 0 ' as in a new process; Load resets the rest
         Forms.Imgview.Show()
         Settle()
     End Sub

@@ -18,7 +18,7 @@ Public Class QuizTests
         view.Command1.PerformClick()
         Click(WrongPicture())
         Assert.Equal(10, Tokuten)
-        Assert.Equal(1, TotalQuestions)
+        Assert.Equal(1, CorrectAnswers)
         Assert.Equal(left, view.Picture1.Left)
         Assert.True(If(Sentak = 1, view.PictureBox2, view.PictureBox1).Visible)
     End Sub

@@ -15,7 +15,7 @@ Public Class ResultsTests
 
         results.Command1.PerformClick()
         Assert.True(results.IsDisposed)
-        Assert.Equal(0, Monsu + Tokuten + TotalQuestions)
+        Assert.Equal(0, Monsu + Tokuten + CorrectAnswers)
         Assert.Equal(0, Forms.Imgview.Picture1.Left)
         Assert.True(Forms.Imgview.Image3.Visible)
     End Sub
