@@ -327,24 +327,24 @@ Friend Class Imgview
         Dim rx, ry As Double
         If Clipped = True Then
             On Error Resume Next
-            ' ry is the horizontal ratio (it scales Left and Width) and rx the vertical one (Top
-            ' and Height). Example: 800 by 600 resized to 1200 by 600 gives ry = 1.5 and rx = 1.0.
-            ry = Me.Width / clpScaleWidth
-            rx = Me.Height / clpScaleHeight
+            ' rx is the horizontal ratio (it scales Left and Width) and ry the vertical one (Top
+            ' and Height). Example: 800 by 600 resized to 1200 by 600 gives rx = 1.5 and ry = 1.0.
+            rx = Me.Width / clpScaleWidth
+            ry = Me.Height / clpScaleHeight
 
             For Each ctl In ctls
                 With ctl
-                    .csControl.Top = .csTop * rx
-                    .csControl.Left = .csLeft * ry
-                    .csControl.Width = .csWidth * ry
-                    .csControl.Height = .csHeight * rx
+                    .csControl.Top = .csTop * ry
+                    .csControl.Left = .csLeft * rx
+                    .csControl.Width = .csWidth * rx
+                    .csControl.Height = .csHeight * ry
 
                     ' Fonts follow the smaller ratio so text still fits the axis that grew least;
                     ' in the example above a 20 pt font stays 20.
-                    If rx < ry Then
-                        fs = .csFontSize * rx
-                    Else
+                    If ry < rx Then
                         fs = .csFontSize * ry
+                    Else
+                        fs = .csFontSize * rx
                     End If
                     .csControl.Font = New System.Drawing.Font("MS UI Gothic", fs, System.Drawing.FontStyle.Regular)
 
