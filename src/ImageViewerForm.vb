@@ -48,12 +48,12 @@ Friend Class Imgview
         GetCurDir()
         SquareWidth = Image1.Width
         SquareHeight = Image1.Height
-        IMTop(1) = Image1.Top
+        ImageTop(1) = Image1.Top
         ImageLeft(1) = Image1.Left
-        IMTop(2) = Image3.Top
+        ImageTop(2) = Image3.Top
         ImageLeft(2) = Image3.Left
 
-        IMTop(3) = Image4.Top
+        ImageTop(3) = Image4.Top
         ImageLeft(3) = Image4.Left
 
         set_open()
@@ -201,14 +201,14 @@ Friend Class Imgview
             ' is set to the square and the other keeps the picture's proportions; example: iw 400 and
             ' ih 200 with a 281 by 241 square give width 281 and height 281 * 200 / 400 = 140.5.
             If iw <= SquareWidth And ih <= SquareHeight Then
-                Image1.Top = ToPixelsUserY(IMTop(Index) + (SquareHeight - ih) / 2, 0, 573.853, 556)
+                Image1.Top = ToPixelsUserY(ImageTop(Index) + (SquareHeight - ih) / 2, 0, 573.853, 556)
                 Image1.Left = ToPixelsUserX(ImageLeft(Index) + (SquareWidth - iw) / 2, 0, 794, 794)
 
             ElseIf iw >= ih Then
 
                 Image1.Width = ToPixelsUserWidth(SquareWidth, 794, 794)
                 Image1.Height = ToPixelsUserHeight((SquareWidth * ih / iw), 573.853, 556)
-                Image1.Top = ToPixelsUserY(IMTop(Index) + (SquareHeight - FromPixelsUserHeight(Image1.Height, 573.853, 556)) / 2, 0, 573.853, 556)
+                Image1.Top = ToPixelsUserY(ImageTop(Index) + (SquareHeight - FromPixelsUserHeight(Image1.Height, 573.853, 556)) / 2, 0, 573.853, 556)
                 Image1.Left = ToPixelsUserX(ImageLeft(Index), 0, 794, 794)
 
             Else
@@ -216,7 +216,7 @@ Friend Class Imgview
 
                 Image1.Width = ToPixelsUserWidth((SquareHeight * iw / ih), 794, 794)
                 Image1.Height = ToPixelsUserHeight(SquareHeight, 573.853, 556)
-                Image1.Top = ToPixelsUserY(IMTop(Index), 0, 573.853, 556)
+                Image1.Top = ToPixelsUserY(ImageTop(Index), 0, 573.853, 556)
                 Image1.Left = ToPixelsUserX(ImageLeft(Index) + (SquareWidth - FromPixelsUserWidth(Image1.Width, 794, 794)) / 2, 0, 794, 794)
             End If
             Image1.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage

@@ -34,7 +34,7 @@ Module Module1
 	Public Const Maxfiles As Short = 32000
 	Public Const MaxCel As Short = 3
 	
-	Public IMTop(MaxCel) As Single
+	Public ImageTop(MaxCel) As Single
 	Public ImageLeft(MaxCel) As Single
 	Public ImageWidth(MaxCel) As Single
 	Public ImageHeight(MaxCel) As Single
