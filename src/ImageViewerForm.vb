@@ -21,15 +21,15 @@ Friend Class Imgview
         Def_path = My.Application.Info.DirectoryPath
         ' Ensures a trailing backslash so file names can be appended directly.
         If Microsoft.VisualBasic.Right(Def_path, 1) <> "\" Then Def_path = Def_path + "\"
-        Daisu = CShort(0)
-        Junbi = CShort(0)
-        Tokuten = CShort(0)
-        Monsu = CShort(0)
-        Interval = CShort(2000)
-        keishiki = CShort(0)
-        PassingScore = CShort(70)
-        setChk1 = CBool(1)
-        setChk2 = CBool(0)
+        Daisu = 0
+        Junbi = 0
+        Tokuten = 0
+        Monsu = 0
+        Interval = 2000
+        keishiki = 0
+        PassingScore = 70
+        setChk1 = True
+        setChk2 = False
         If Dialog1.CheckBox1.Checked Then
             Command1.Visible = True
         Else
@@ -264,7 +264,7 @@ Friend Class Imgview
 
         If ViewWidth < -Picture2.Width Then
             ViewLeft = 1
-            PictureTop = PictureTop - CShort(120)
+            PictureTop = PictureTop - 120
             Picture3.Top = PictureTop
             If PictureTop < 0 Then Timer1.Enabled = False
 
@@ -284,7 +284,7 @@ Friend Class Imgview
         ' Mirror of Timer1: moves Picture3 right until it passes the form's width.
         If ViewWidth > Width Then
             ViewLeft = 0
-            PictureTop = PictureTop - CShort(120)
+            PictureTop = PictureTop - 120
             Picture2.Top = PictureTop
             If PictureTop < 0 Then Timer2.Enabled = False
 
@@ -354,8 +354,8 @@ Friend Class Imgview
             ' snapshot and are re-centred here. The progress marker and slide pictures are also
             ' placed from the new width, not scaled.
             Picture1.Left = CInt(CorrectAnswers * ((Width - Picture1.Width - 5) / 10))
-            Picture2.Left = CInt(Width + 5)
-            Picture3.Left = CInt(-Picture3.Width - 5)
+            Picture2.Left = Width + 5
+            Picture3.Left = -Picture3.Width - 5
             Shape5.Width = CInt(CorrectAnswers * ((Width - Picture1.Width - 6) / 10))
             PictureBox1.Top = CInt((Image3.Height - PictureBox1.Height) / 2)
             PictureBox1.Left = CInt((Image3.Width - PictureBox1.Width) / 2)
