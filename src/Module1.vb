@@ -51,13 +51,12 @@ Module Module1
 	''' SWP_NOSIZE and SWP_NOMOVE keep size and position, so the zero coordinates are ignored.
 	''' </summary>
 	Public Sub SetWindowTop(ByRef hWnd As Integer)
-		Dim r As Integer
 		Const SWP_NOSIZE As Integer = &H1
 		Const SWP_NOMOVE As Integer = &H2
 		Const HWND_TOPMOST As Integer = -1
 		Const HWND_NOTOPMOST As Integer = -2
 		
-		r = SetWindowPos(hWnd, HWND_TOPMOST, 0, 0, 0, 0, SWP_NOSIZE Or SWP_NOMOVE)
+		SetWindowPos(hWnd, HWND_TOPMOST, 0, 0, 0, 0, SWP_NOSIZE Or SWP_NOMOVE)
 	End Sub
 	
 	
@@ -68,7 +67,6 @@ Module Module1
 		Dim textstream As System.IO.StreamReader
 		textstream = New System.IO.StreamReader("readset.txt", System.Text.Encoding.GetEncoding("shift_jis"))
 		
-		FileContents = ""
 		FileContents = textstream.ReadToEnd
 		Curdirs = FileContents
 		
@@ -77,7 +75,6 @@ Module Module1
 	
 	
 	Public Sub set_open()
-		Dim strbuff As String
 		System.Windows.Forms.Cursor.Current = System.Windows.Forms.Cursors.WaitCursor
 		
 		Open7.Left = VB6.TwipsToPixelsX((VB6.PixelsToTwipsX(System.Windows.Forms.Screen.PrimaryScreen.Bounds.Width) - VB6.PixelsToTwipsX(Open7.Width)) / 2)
@@ -190,11 +187,6 @@ Module Module1
 	
 	
 	Public Sub owari()
-		Dim AppName As String
-		Dim h As System.IntPtr
-		Dim retcode As Integer
-		Dim sound As Short
-		
 		Imgview.Picture2.Enabled = False
 		Imgview.Picture3.Enabled = False
 		
@@ -210,9 +202,7 @@ Module Module1
 			PictureTop = Imgview.Height - (Imgview.Picture2.Height * 1.5)
 			Imgview.Picture2.Visible = True
 			Imgview.Picture3.Visible = True
-			AppName = "goal.wav"
-			sound = 0
-			Call wave_play(AppName, sound)
+			Call wave_play("goal.wav", 0)
 			Imgview.Timer1.Enabled = True
 			Imgview.Timer2.Enabled = True
 		End If
@@ -239,10 +229,7 @@ Module Module1
 		End If
 		Open7.Text1.Visible = True
 		
-		h = Open7.Handle
-		retcode = h.ToInt32
-		
-		SetWindowTop(retcode)
+		SetWindowTop(Open7.Handle.ToInt32)
 		
 		Open7.Show()
 	End Sub
@@ -253,14 +240,10 @@ Module Module1
 	''' ends. Def_path must end with a separator.
 	''' </summary>
 	Public Sub wave_play(ByRef fnm As String, ByRef sw As Short) 'ｳｪｲﾌﾞﾌｧｲﾙの再生
-		Dim ans As Short
-		Dim tmp As String
 		If sw = 0 Then
-			tmp = Def_path & fnm
-			ans = sndPlaySound(tmp, SND_ASYNC)
+			sndPlaySound(Def_path & fnm, SND_ASYNC)
 		Else
-			tmp = Def_path & fnm
-			ans = sndPlaySound(tmp, SND_SYNC)
+			sndPlaySound(Def_path & fnm, SND_SYNC)
 		End If
 	End Sub
 End Module

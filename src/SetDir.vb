@@ -6,7 +6,6 @@ Friend Class SetDir
 	Inherits System.Windows.Forms.Form
 	
 	Private Sub Command1_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command1.Click
-		Dim buf As String
 		Dim textstream As System.IO.StreamWriter
 		
 		' Overwrites readset.txt with the chosen folder, trailing backslash included, for
