@@ -97,9 +97,6 @@ Module Module1
 		' When Monsu reaches 10 the results window is shown instead of a new round.
 		If Monsu = 10 Then owari() : Exit Sub
 		
-		For i = 0 To 3
-		Next
-		
 		If SetDir.File1.Items.Count = 0 Then Exit Sub
 		
 		For i = 0 To SetDir.File1.Items.Count - 1
